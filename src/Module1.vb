@@ -28,7 +28,13 @@ Module Module1
     Public Sub ProcessStart(ByVal FileName As String)
         Try
             ' An absolute FileName replaces the application directory.
-            System.Diagnostics.Process.Start(System.IO.Path.Combine(My.Application.Info.DirectoryPath, FileName))
+            Dim path As String = System.IO.Path.Combine(My.Application.Info.DirectoryPath, FileName)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                ' Mono opens no document by itself, so the desktop's xdg-open is asked to.
+                System.Diagnostics.Process.Start("xdg-open", Chr(34) & path & Chr(34))
+            Else
+                System.Diagnostics.Process.Start(path)
+            End If
         Catch ex As Exception
             Beep()
         End Try
