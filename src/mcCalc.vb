@@ -11,7 +11,8 @@ Public Class mcCalc
     ''' value is not meaningful.
     ''' </summary>
     Public Function evaluate(ByVal text As String) As Double
-        式 = text
+        ' Replace gives Nothing for an empty line, which VB reads as "".
+        式 = If(text, "")
         位置 = 0
         ok = True
         Dim r As Double = 加減算()
