@@ -59,7 +59,8 @@ Public Class Form計算式
         ' border between two.
         Dim p As New Point(4, y + Font高 * 0.5)
         Dim i As Integer = TextBox1.GetCharIndexFromPosition(p)
-        Return TextBox1.GetLineFromCharIndex(i) 'その行番号を見つけ返す
+        ' Mono counts lines from 1, so the line of the first character is taken off.
+        Return TextBox1.GetLineFromCharIndex(i) - TextBox1.GetLineFromCharIndex(0) 'その行番号を見つけ返す
     End Function
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
@@ -361,7 +362,7 @@ Public Class Form計算式
         With TextBoxA
             Dim i As Integer = .GetFirstCharIndexOfCurrentLine
 
-            Dim lineNo As Integer = TextBoxA.GetLineFromCharIndex(i)
+            Dim lineNo As Integer = TextBoxA.GetLineFromCharIndex(i) - TextBoxA.GetLineFromCharIndex(0)
             If lineNo < TextBoxA.Lines.Length Then
                 Dim s As String = TextBoxA.Lines(lineNo)
                 ClipMsg(s)
