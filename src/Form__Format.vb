@@ -13,6 +13,8 @@ Public Class Form日付Format
 
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        ' The binding writes the setting only after this handler, so the new text is written first.
+        My.Settings.日付Format = TextBox1.Text
         Form日付.リスト表現()
     End Sub
 
