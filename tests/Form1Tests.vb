@@ -114,6 +114,26 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub タイトルバーと欄の最初のクリックだけがクリップボードを読み直す()
+        Dim f = My.Forms.Form1
+        f.Show()
+        Dim wndProc = GetType(Form1).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+
+        Clipboard.SetText("右")
+        wndProc.Invoke(f, {Message.Create(f.Handle, &HA4, New IntPtr(1), IntPtr.Zero)})
+        Assert.NotEqual("右", f.TextBox1.Text)
+        wndProc.Invoke(f, {Message.Create(f.Handle, &HA4, New IntPtr(2), IntPtr.Zero)})
+        Assert.Equal("右", f.TextBox1.Text)
+
+        Clipboard.SetText("欄")
+        発生(f.TextBox1, "MouseClick", クリック)
+        Assert.Equal("欄", f.TextBox1.Text)
+        Clipboard.SetText("二度目")
+        発生(f.TextBox1, "MouseClick", クリック)
+        Assert.Equal("欄", f.TextBox1.Text)
+    End Sub
+
+    <Fact>
     Public Sub コピーしたファイルはパスを1行ずつ読む()
         Dim col As New Specialized.StringCollection
         col.Add("/tmp/a.txt")
