@@ -601,7 +601,7 @@ Public Class Form1
         If Strings.Right(tag, 1) <> "/" Then
             Dim スラッシュを付加するタグ() As String = {"meta", "img", "br", "hr", "area", "base", "basefont", "col", "frame", "input", "isindex", "link", "param"}
             For idx = 0 To スラッシュを付加するタグ.Length - 1
-                Dim stag As String = Mid(tag, 1, Len(スラッシュを付加するタグ(idx)))
+                Dim stag As String = Split(tag, " ")(0)
                 If stag = スラッシュを付加するタグ(idx) Then
                     os.Append(" /")
                     Exit For

@@ -90,10 +90,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub XHTMLは引用符の外を小文字にし空要素を閉じHTMLで戻す()
-        Assert.Equal("<br /><img src=""A.png"" /><p class='X'><!DOCTYPE HTML><hr/>",
-                     押す("<BR><IMG SRC=""A.png""><P CLASS='X'><!DOCTYPE HTML><hr/>", Function(f) f.ButtonXhtml))
+        Assert.Equal("<br /><img src=""A.png"" /><p class='X'><!DOCTYPE HTML><hr/><colgroup><col span=""2"" /></colgroup><frameset>",
+                     押す("<BR><IMG SRC=""A.png""><P CLASS='X'><!DOCTYPE HTML><hr/><colgroup><col span=""2""></colgroup><frameset>", Function(f) f.ButtonXhtml))
         My.Forms.Form1.ButtonHtml.PerformClick()
-        Assert.Equal("<br><img src=""A.png""><p class='X'><!DOCTYPE HTML><hr>", Clipboard.GetText())
+        Assert.Equal("<br><img src=""A.png""><p class='X'><!DOCTYPE HTML><hr><colgroup><col span=""2""></colgroup><frameset>", Clipboard.GetText())
     End Sub
 
     <Fact>
