@@ -600,8 +600,8 @@ Public Class Form1
         ' becomes "<br />" and `<IMG SRC="A.png">` becomes `<img src="A.png" />`.
         If Strings.Right(tag, 1) <> "/" Then
             Dim スラッシュを付加するタグ() As String = {"meta", "img", "br", "hr", "area", "base", "basefont", "col", "frame", "input", "isindex", "link", "param"}
+            Dim stag As String = Split(tag, " ")(0)
             For idx = 0 To スラッシュを付加するタグ.Length - 1
-                Dim stag As String = Split(tag, " ")(0)
                 If stag = スラッシュを付加するタグ(idx) Then
                     os.Append(" /")
                     Exit For
