@@ -277,10 +277,11 @@ Public Class Form1
         Dim tableClass As String = TextBoxClass名.Text
 
         ' Rows are split on CRLF and cells on tabs; the grid takes the width of the widest row,
-        ' and cells that a shorter row lacks stay empty.
+        ' and cells that a shorter row lacks stay empty. A final line break makes no row.
         Dim lines() As String = Split(txt, vbCrLf)
 
         Dim lastI = lines.Length - 1
+        If lastI > 0 AndAlso lines(lastI) = "" Then lastI -= 1
 
         Dim xMax As Integer = 1
         For i = 0 To lastI
@@ -320,7 +321,13 @@ Public Class Form1
 
                     Dim tdheight As Integer = 1
                     For i = y + 1 To lastI
-                        If cells(x, i) <> "" Then
+                        ' A row below is taken only where it is empty from its first cell through
+                        ' this cell's columns, so no cell there takes the same cells as colspan.
+                        Dim 空き As Boolean = True
+                        For j = 0 To x + tdwidth - 1
+                            If cells(j, i) <> "" Then 空き = False
+                        Next j
+                        If Not 空き Then
                             Exit For
                         End If
                         tdheight += 1

@@ -58,15 +58,19 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TABLEは空のセルをcolspanとrowspanにしクラスを付ける()
-        Dim t = 押す("a" & vbTab & "" & vbTab & "b" & vbCrLf & "" & vbTab & "c" & vbTab & "d", Function(f) f.ButtonTable)
+        ' A cell empty on its left takes no rowspan over it, and a final line break makes no row.
+        Dim t = 押す("a" & vbTab & "b" & vbTab & "c" & vbCrLf & "" & vbTab & "d" & vbTab & "" & vbCrLf & "e" & vbCrLf, Function(f) f.ButtonTable)
         Assert.Equal("<table class=""c"">" & vbCrLf &
                      vbTab & "<tr class=""c1"">" & vbCrLf &
-                     vbTab & vbTab & "<td class=""c0"" rowspan=""2"" colspan=""2"">a</td>" & vbCrLf &
-                     vbTab & vbTab & "<td class=""c2"">b</td>" & vbCrLf &
+                     vbTab & vbTab & "<td class=""c0"" rowspan=""2"">a</td>" & vbCrLf &
+                     vbTab & vbTab & "<td class=""c1"">b</td>" & vbCrLf &
+                     vbTab & vbTab & "<td class=""c2"">c</td>" & vbCrLf &
                      vbTab & "</tr>" & vbCrLf &
                      vbTab & "<tr class=""c2"">" & vbCrLf &
-                     vbTab & vbTab & "<td class=""c1"">c</td>" & vbCrLf &
-                     vbTab & vbTab & "<td class=""c2"">d</td>" & vbCrLf &
+                     vbTab & vbTab & "<td class=""c1"" colspan=""2"">d</td>" & vbCrLf &
+                     vbTab & "</tr>" & vbCrLf &
+                     vbTab & "<tr class=""c3"">" & vbCrLf &
+                     vbTab & vbTab & "<td class=""c0"" colspan=""3"">e</td>" & vbCrLf &
                      vbTab & "</tr>" & vbCrLf &
                      "</table>", t)
     End Sub
