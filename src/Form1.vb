@@ -454,7 +454,7 @@ Public Class Form1
         s = 文字 & Replace(s, vbCrLf, vbCrLf & 文字)
 
         '末尾の行頭空白を削除
-        If Strings.Right(s, 1) = 文字 Then
+        If s = 文字 OrElse Strings.Right(s, 3) = vbCrLf & 文字 Then
             s = Strings.Left(s, Len(s) - 1)
         End If
         Return s
