@@ -101,6 +101,8 @@ Public Class Form計算式
 
         '全角数字を環境依存しない半角数字に戻す
         myText = 半角化(myText, 3)
+        ' A final "=", as typed on a calculator, is dropped, so "1+2=" reads as 1+2.
+        myText = myText.TrimEnd(" "c, "="c)
 
         Dim p As Integer = InStr(myText, "=")
 
@@ -125,8 +127,13 @@ Public Class Form計算式
         ' A definition line stores its value even when evaluation failed, then exits. Its row
         ' keeps 0/False from the ReDim, so it shows blank and adds nothing to the total.
         If f変数作成 Then
-            変数名List.Add(strVarName)
-            変数値list.Add(r)
+            ' A name defined again keeps its place and takes the new value.
+            If 変数名List.Contains(strVarName) Then
+                変数値list(変数名List.IndexOf(strVarName)) = r
+            Else
+                変数名List.Add(strVarName)
+                変数値list.Add(r)
+            End If
 
             Exit Sub
         End If
@@ -149,8 +156,9 @@ Public Class Form計算式
         For i As Integer = 0 To 変数名List.Count - 1
             Dim varName As String = 変数名List(i)
             Dim varValue As String = 変数値list(i)
-            ' Names are replaced as plain text, in definition order, and only names defined on
-            ' earlier lines are known. Every occurrence is replaced, even inside a longer word.
+            ' Names are replaced as plain text, in the order of their first definition, with the
+            ' latest value, and only names defined on earlier lines are known. Every occurrence is
+            ' replaced, even inside a longer word.
             ' With x=5 defined, "x*2" becomes "5*2".
             s = Replace(s, varName, varValue)
         Next

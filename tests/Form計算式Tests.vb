@@ -23,9 +23,10 @@ Public Class Form計算式Tests
 
     <Fact>
     Public Sub 名前を定義すると後の行で使え定義の行は答えを示さない()
-        Dim c = 計算("x = 5", "", "x*2", "y=x-1", "y*y")
-        Assert.Equal({"", "", "10", "", "16"}, c.TextBoxA.Lines.Take(5))
-        Assert.Equal("26", c.Button合計.Text)
+        ' A name defined again takes its new value, and a final "=" makes no name.
+        Dim c = 計算("x = 5", "", "x*2", "y=x-1", "y*y", "x = 7", "x*2", "1+2=", "2*2")
+        Assert.Equal({"", "", "10", "", "16", "", "14", "3", "4"}, c.TextBoxA.Lines.Take(9))
+        Assert.Equal("47", c.Button合計.Text)
     End Sub
 
     <Fact>
