@@ -56,8 +56,9 @@ Public Class Form計算式
     'テキストの中のy座標位置にある行番号を見つける
     Function yから行番号(ByVal y As Integer) As Integer
         ' The probe is half a line below y at x=4, so the point lands inside a line, not on the
-        ' border between two.
-        Dim p As New Point(4, y + Font高 * 0.5)
+        ' border between two. Mono adds the scroll to the first character's Y and reads the probe
+        ' as unscrolled, so that scroll is added to y; elsewhere that Y is 1 or less.
+        Dim p As New Point(4, y + Font高 * 0.5 + Math.Max(0, TextBox1.GetPositionFromCharIndex(0).Y - 1))
         Dim i As Integer = TextBox1.GetCharIndexFromPosition(p)
         ' Mono counts lines from 1, so the line of the first character is taken off.
         Return TextBox1.GetLineFromCharIndex(i) - TextBox1.GetLineFromCharIndex(0) 'その行番号を見つけ返す
@@ -390,8 +391,10 @@ Public Class Form計算式
         With TextBox1
             For i As Integer = 0 To .Lines.Length - 1
                 Dim ansLine As String = ""
-                ' Formula lines without an answer row get an empty answer and no "=".
-                If i < TextBoxA.Lines.Length Then ansLine = TextBoxA.Lines(i)
+                ' Answer rows start at the top line they were shown for; formula lines without an
+                ' answer row get an empty answer and no "=".
+                Dim k As Integer = i - 表示先頭行メモ
+                If k >= 0 AndAlso k < TextBoxA.Lines.Length Then ansLine = TextBoxA.Lines(k)
                 sb.Append(ansLine & vbTab)
                 If ansLine <> "" Then sb.Append("=")
                 sb.Append(vbTab & .Lines(i) & vbCrLf)

@@ -84,6 +84,16 @@ Public Class Form計算式Tests
         Assert.Equal("3" & vbTab & "=" & vbTab & "1+2" & vbCrLf &
                      vbTab & vbTab & "abc" & vbCrLf &
                      "3" & vbTab & "=" & vbTab & "合計" & vbCrLf, Clipboard.GetText())
+
+        ' Scrolled to the end, the answer rows are the bottom lines' and stay beside them.
+        c = 計算(Enumerable.Range(1, 60).Select(Function(i) CStr(i)).ToArray())
+        c.TextBox1.Select(c.TextBox1.TextLength, 0)
+        c.TextBox1.ScrollToCaret()
+        待つ(400)
+        Assert.Contains("60", c.TextBoxA.Lines)
+        c.Button全選択.PerformClick()
+        Assert.Contains(vbTab & vbTab & "1" & vbCrLf, Clipboard.GetText())
+        Assert.Contains("60" & vbTab & "=" & vbTab & "60" & vbCrLf, Clipboard.GetText())
     End Sub
 
     <Fact>
