@@ -129,8 +129,9 @@ Public Class Form計算式
         ' keeps 0/False from the ReDim, so it shows blank and adds nothing to the total.
         If f変数作成 Then
             ' A name defined again keeps its place and takes the new value.
-            If 変数名List.Contains(strVarName) Then
-                変数値list(変数名List.IndexOf(strVarName)) = r
+            Dim 既存 As Integer = 変数名List.IndexOf(strVarName)
+            If 既存 >= 0 Then
+                変数値list(既存) = r
             Else
                 変数名List.Add(strVarName)
                 変数値list.Add(r)
