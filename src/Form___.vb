@@ -105,8 +105,6 @@ Public Class Form計算式
         ' A final "=", as typed on a calculator, is dropped, so "1+2=" reads as 1+2.
         myText = myText.TrimEnd(" "c, "="c)
 
-        Dim p As Integer = InStr(myText, "=")
-
         ' The pattern is not anchored. Any word directly before an "=" (spaces allowed) makes the
         ' line a definition, and everything after that "=" becomes its expression.
         Dim rg As New System.Text.RegularExpressions.Regex(
