@@ -240,7 +240,7 @@ Public Class Form1
         Call DispText(txt)
     End Sub
 
-    Private Sub Button行連結_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button行連結.Click
+    Private Sub Button行連結_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button行連結.Click
         Dim sb As New StringBuilder
 
         Dim txt As String = GetText()
@@ -569,8 +569,8 @@ Public Class Form1
         Call DispText(txt)
     End Sub
 
-    Private Shared Function Xhtmlタグ処理(ByVal CharClass As Match) As String
-        Dim tag As String = CharClass.Value
+    Private Shared Function Xhtmlタグ処理(ByVal m As Match) As String
+        Dim tag As String = m.Value
 
         ' Tags starting with "<!", such as comments and doctype, are returned unchanged.
         If Mid(tag, 2, 1) = "!" Then
