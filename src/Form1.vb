@@ -208,7 +208,7 @@ Public Class Form1
         Dim z As Integer
 
         For i = 1 To Len(txt)
-            z = AscW(CChar(Mid(txt, i, 1)))
+            z = AscW(Mid(txt, i, 1))
 
             bNar = (z >= zStart And z <= zEnd)
 
