@@ -101,7 +101,7 @@ Public Class Form計算式
         End If
 
         '全角数字を環境依存しない半角数字に戻す
-        myText = 半角化(myText, 3)
+        myText = 半角化(myText, 数式)
         ' A final "=", as typed on a calculator, is dropped, so "1+2=" reads as 1+2.
         myText = myText.TrimEnd(" "c, "="c)
 
