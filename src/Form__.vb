@@ -17,7 +17,7 @@ Public Class Form日付
     End Sub
 
     Public Sub リスト表現()
-        Dim Fmts As String() = Split(My.Settings.日付Format, vbNewLine)
+        Dim Fmts As String() = Split(Replace(My.Settings.日付Format, vbCrLf, vbLf), vbLf)
         With ListBox表現
             .Items.Clear()
             For Each fmt As String In Fmts

@@ -50,6 +50,9 @@ Public Class Form日付Tests
 
             fmt.TextBox1.Text = "yyyy" & vbCrLf & "" & vbCrLf & "MM"
             Assert.Equal({Today.ToString("yyyy"), Today.ToString("MM")}, 一覧(d))
+            ' A line typed with Enter in Mono's TextBox ends in a lone LF.
+            fmt.TextBox1.Text = "yyyy" & vbLf & "MM"
+            Assert.Equal({Today.ToString("yyyy"), Today.ToString("MM")}, 一覧(d))
         Finally
             My.Settings.日付Format = 元
         End Try
